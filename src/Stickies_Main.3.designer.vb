@@ -1,0 +1,4 @@
+Partial Class Stickies_Main
+    Inherits System.Windows.Forms.Form
+
+End Class
