@@ -385,7 +385,7 @@ Partial Public Class Stickies_Main
         Else
             Graphics_Reset("Security")
         End If
-        oBackups_AutoBackup()
+        If Flag_AutoBackup = True Then oBackups_AutoBackup()
         Graphics.Enabled = True
     End Sub
 
