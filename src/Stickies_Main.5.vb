@@ -148,7 +148,7 @@ Partial Public Class Stickies_Main
             If List_Backups_Files.Text.Contains(">") Or List_Backups_Files.Text = "" Then
                 oAlerts_Taskbar("Warning", "Please Select a Backup to Remove and Try Again")
             Else
-                My.Computer.FileSystem.DeleteFile(Location_Backups & Current_Backup & List_Backups_Files.Text)
+                My.Computer.FileSystem.DeleteFile(Location_Backups & Current_Backup & "/" & List_Backups_Files.Text)
                 oList_Refresh("Backups")
             End If
         Catch ex As Exception
