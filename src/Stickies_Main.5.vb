@@ -304,6 +304,7 @@ Partial Public Class Stickies_Main
                             Format = IO.Path.GetExtension(Objectstring2)
                             Format = Format.ToUpper
                             Field_Sticky_Document.SaveFile(Objectstring2, RichTextBoxStreamType.RichText)
+                            List_Import_Done.Items.Add(Item)
                         End If
                     Catch ex As Exception
                     End Try
