@@ -83,6 +83,12 @@ Public Module Program
         Settle(main)
     End Sub
 
+    ''' <summary>Types at the end of the sticky being edited.</summary>
+    Public Sub Type(main As Stickies_Main, text As String)
+        main.Field_Sticky_Document.Select(main.Field_Sticky_Document.TextLength, 0)
+        main.Field_Sticky_Document.SelectedText = text
+    End Sub
+
     Public Sub DoubleClick(main As Stickies_Main, handler As String)
         Run(main, handler, Nothing, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
         Settle(main)
@@ -91,4 +97,59 @@ Public Module Program
     Public Function Balloon(main As Stickies_Main) As String
         Return main.Taskbar.BalloonTipText
     End Function
+
+    ''' <summary>The text of a sticky in the library.</summary>
+    Public Function Library(name As String) As String
+        Using box As New RichTextBox
+            box.LoadFile(DataFile("Library/" & name))
+            Return box.Text
+        End Using
+    End Function
+
+    ''' <summary>Answers the next dialog or prompt the program opens, as the user would.</summary>
+    Public Sub Answer(main As Stickies_Main, reply As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If form IsNot main AndAlso form.Visible AndAlso Not form.GetType().Name.Contains("Balloon") Then
+                        timer.Dispose()
+                        reply(form)
+                        Return
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Public Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
+        For Each child As Control In parent.Controls
+            If TypeOf child Is T AndAlso (text Is Nothing OrElse child.Text = text) Then Return CType(child, T)
+            Dim found = Find(Of T)(child, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub Press(dialog As Form, button As String)
+        Find(Of Button)(dialog, button).PerformClick()
+    End Sub
+
+    ''' <summary>Types a path into a file dialog's name box and opens it.</summary>
+    Public Sub ChooseFile(dialog As Form, path As String)
+        dialog.Controls.OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        Press(dialog, "Open")
+    End Sub
+
+    ''' <summary>Picks a folder in the folder dialog's tree and presses OK.</summary>
+    Public Sub ChooseFolder(dialog As Form, path As String)
+        Dim tree = Find(Of TreeView)(dialog)
+        Dim node = tree.Nodes(0).Nodes(0) ' My Computer, then the file system's root
+        For Each part In path.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+            node.Expand()
+            node = node.Nodes.Cast(Of TreeNode)().First(Function(child) child.Text = part)
+        Next
+        tree.SelectedNode = node
+        Press(dialog, "OK")
+    End Sub
 End Module
