@@ -15,18 +15,29 @@ Public Module Program
         Return value
     End Function
 
-    ''' <summary>A new, empty working folder: the data folder "C:/Veldetia/Stickies/" lands in it.</summary>
-    Public Function NewFolder() As String
+    ''' <summary>Ends the last run: its forms are closed and the module state is a fresh process's.</summary>
+    Public Sub Restart()
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
             form.Dispose()
         Next
         For i = 0 To Fields.Length - 1
             Fields(i).SetValue(Nothing, Copy(FirstValues(i)))
         Next
+    End Sub
+
+    ''' <summary>A new, empty working folder: the data folder "C:/Veldetia/Stickies/" lands in it.</summary>
+    Public Function NewFolder() As String
+        Restart()
         Dim folder = Path.Combine(Path.GetTempPath(), "SyraNor." & Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
         Return folder
+    End Function
+
+    ''' <summary>A later launch in the same working folder.</summary>
+    Public Function Relaunch() As Stickies_Main
+        Restart()
+        Return Launch()
     End Function
 
     Public Function DataFile(name As String) As String
