@@ -103,6 +103,8 @@ Public Class StartTests
         Security_Password = "set"
         Run(main, "Context_Taskbar_Opening", Nothing, New ComponentModel.CancelEventArgs())
         Assert.True(main.Field_Taskbar_cmdLock.Enabled)
+        Click(main, main.Field_Taskbar_cmdExit)
+        Assert.True(main.IsDisposed)
     End Sub
 
     <Fact>
