@@ -48,24 +48,25 @@ Public Class LibraryTests
         Click(main, main.Menu_Main_cmdCreate)
         main.Field_Sticky_Document.Text = "new"
         Click(main, main.Field_Sticky_cmdSaveAs)
-        For Each name In {"", "Sticky Name ...", "Taken"}
-            main.Taskbar.BalloonTipText = ""
-            Submit(main, name)
-            Assert.Contains(If(name = "Taken", "already exists", "Valid Sticky Name"), Balloon(main))
-            Assert.Equal("Sticky", Current_Group)
-        Next
+        Refused(main, "", "Sticky Name ...", "Taken")
+        Assert.Equal("Sticky", Current_Group)
         Assert.Equal(2, Directory.GetFiles(DataFile("Library")).Length)
 
         Click(main, main.Menu_Main_cmdClose)
         Click(main, main.Menu_Main_cmdClose)
         main.List_Library.Text = "Other.rtf"
         Click(main, main.Field_Library_bRename)
-        For Each name In {"", "a...b", "Taken"}
+        Refused(main, "", "a...b", "Taken")
+        Assert.True(File.Exists(DataFile("Library/Other.rtf")))
+    End Sub
+
+    ''' <summary>Each name, submitted in the name prompt, is refused with its warning.</summary>
+    Private Shared Sub Refused(main As Stickies_Main, ParamArray names As String())
+        For Each name In names
             main.Taskbar.BalloonTipText = ""
             Submit(main, name)
             Assert.Contains(If(name = "Taken", "already exists", "Valid Sticky Name"), Balloon(main))
         Next
-        Assert.True(File.Exists(DataFile("Library/Other.rtf")))
     End Sub
 
     <Fact>

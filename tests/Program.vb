@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports SyraNor.My
-
 ''' <summary>
 ''' Starts the program the way My.Application does (the splash form, which installs or loads and
 ''' then opens Stickies_Main), each time in a new empty working folder with the module state of a
