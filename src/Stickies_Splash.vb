@@ -1,5 +1,5 @@
 Public Class Stickies_Splash
-    Private Sub Stickies_Splash_Load(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub Stickies_Splash_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         oInitiateLoad()
     End Sub
     Public Sub oInitiateLoad()
