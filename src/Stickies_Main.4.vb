@@ -410,6 +410,7 @@ Partial Public Class Stickies_Main
         End If
         'Reset Sticky
         Field_Sticky_Document.Text = ""
+        Field_Sticky_Document.Select(0, 0)
         ' Must come after the autosave, which needs the current name to write the file.
         Current_Sticky = ""
         Field_Sticky.Text = "Current Sticky - Unsaved Sticky"
@@ -676,9 +677,7 @@ Partial Public Class Stickies_Main
 
     Private Sub oSticky_AddWebLink()
         If Field_Sticky_Document.SelectedText.Contains("http://") Or Field_Sticky_Document.SelectedText.Contains("Http://") Or Field_Sticky_Document.SelectedText.Contains("www.") Then
-            ' Named "Link N.txt" with N = Count_WebBooks + 1, e.g. a count of 3 writes "Link
-            ' 4.txt". Append is True, so if that file already exists the link is added to its end.
-            My.Computer.FileSystem.WriteAllText(Location_WebBooks & "Link " & Count_WebBooks + 1 & ".txt", Field_Sticky_Document.SelectedText, True)
+            My.Computer.FileSystem.WriteAllText(oWebBook_NewFile(), Field_Sticky_Document.SelectedText, True)
             oAlerts_Taskbar("Info", "Selected Link Saved Into Web Books")
         Else
             oAlerts_Taskbar("Warning", "You have not selected a web link: Links should have a http or www at the start")
@@ -691,10 +690,8 @@ Partial Public Class Stickies_Main
     End Sub
 
     Private Sub oSticky_WordCount()
-        ' Splits on single spaces only. "one two three" gives UBound 2, so 3 words. Two spaces in
-        ' a row count an extra word, line breaks do not separate words, and an empty note reports
-        ' 1.
-        Dim strArray() As String = Split(Field_Sticky_Document.Text, " ")
+        ' Splits on spaces and line breaks, leaving out empty pieces, so an empty note reports 0.
+        Dim strArray() As String = Field_Sticky_Document.Text.Split(New Char() {" "c, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
         oAlerts_Taskbar("Info", UBound(strArray) + 1 & " Words in this Sticky")
         Field_Sticky_Document.Focus()
     End Sub

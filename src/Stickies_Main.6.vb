@@ -81,12 +81,21 @@ Partial Public Class Stickies_Main
 
 #Region "WebLinks"
 
+    ''' <summary>
+    ''' The first "Link N.txt" from one past Count_WebBooks that no file holds yet, so with 3 links
+    ''' it is "Link 4.txt" unless that one is taken. Every new link lands in a file of its own.
+    ''' </summary>
+    Private Function oWebBook_NewFile() As String
+        Dim File_Page As Single = Count_WebBooks + 1
+        Do While My.Computer.FileSystem.FileExists(Location_WebBooks & "Link " & File_Page & ".txt")
+            File_Page = File_Page + 1
+        Loop
+        Return Location_WebBooks & "Link " & File_Page & ".txt"
+    End Function
+
     Private Sub oWebBook_Save()
         Try
-            ' The new file is numbered one past Count_WebBooks, so with 3 links it writes "Link
-            ' 4.txt". The append flag means an existing file of that name gets the text added to
-            ' its end.
-            My.Computer.FileSystem.WriteAllText(Location_WebBooks & "Link " & Count_WebBooks + 1 & ".txt", Field_Input_tInput.Text, True)
+            My.Computer.FileSystem.WriteAllText(oWebBook_NewFile(), Field_Input_tInput.Text, True)
             ' Closing the box and refreshing only happen after the write succeeds. On failure the
             ' box stays open with the text still in it.
             Graphics_SwitchInputBox("Close")
@@ -396,7 +405,7 @@ Partial Public Class Stickies_Main
     Private Sub oAlerts_Taskbar(ByVal Type As String, ByVal Message As String)
         Try
             Select Case Type
-                Case "Info"
+                Case "Info", "Information"
                     Taskbar.BalloonTipIcon = ToolTipIcon.Info
                 Case "Warning"
                     Taskbar.BalloonTipIcon = ToolTipIcon.Warning

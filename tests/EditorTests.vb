@@ -91,9 +91,12 @@ Public Class EditorTests
 
     <Fact>
     Public Sub Job08_WordCountBalloon()
-        Dim main = Editor("one two three")
+        Dim main = Editor("one  two" & vbLf & "three")
         Click(main, main.Field_Sticky_bWordCount)
         Assert.Equal("3 Words in this Sticky", Balloon(main))
+        main.Field_Sticky_Document.Text = ""
+        Click(main, main.Field_Sticky_bWordCount)
+        Assert.Equal("0 Words in this Sticky", Balloon(main))
     End Sub
 
     <Fact>
@@ -109,6 +112,12 @@ Public Class EditorTests
         Assert.Equal("No More Occurances Found In This Sticky...", Balloon(main))
         Submit(main, "bird")
         Assert.Equal("Could Not Find That Text In This Sticky...", Balloon(main))
+
+        ' leaving the sticky with part of its text selected
+        main.Field_Sticky_Document.Select(4, 3)
+        Click(main, main.Menu_Main_cmdClose)
+        Click(main, main.Menu_Main_cmdClose)
+        Assert.Equal("Library", Current_Group)
     End Sub
 
     <Fact>

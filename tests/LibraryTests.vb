@@ -77,8 +77,11 @@ Public Class LibraryTests
         Assert.Equal("Text of Diary", main.Field_Sticky_Document.Text.TrimEnd())
         Assert.Equal("Current Sticky - Diary.rtf", main.Field_Sticky.Text)
         Type(main, " saved")
+        Click(main, main.Field_Sticky_cmdWebBook)
+        Assert.Equal(ToolTipIcon.Warning, main.Taskbar.BalloonTipIcon)
         Click(main, main.Menu_Main_cmdSave)
         Assert.EndsWith(" saved", Library("Diary.rtf").TrimEnd())
+        Assert.Equal(ToolTipIcon.Info, main.Taskbar.BalloonTipIcon)
 
         Type(main, " autosaved")
         Click(main, main.Menu_Main_cmdClose)

@@ -110,13 +110,25 @@ Public Class SectionTests
 
         Click(main, main.Menu_Main_cmdClose)
         Click(main, main.Menu_Main_cmdCreate)
-        main.Field_Sticky_Document.Text = "see www.example.com today"
+        main.Field_Sticky_Document.Text = "see www.example.com and http://example.org"
         Click(main, main.Field_Sticky_cmdWebBook)
         Assert.StartsWith("You have not selected a web link", Balloon(main))
         main.Field_Sticky_Document.Select(4, 15)
         Click(main, main.Field_Sticky_cmdWebBook)
         Assert.Equal("www.example.com", File.ReadAllText(DataFile("WebBooks/Link 1.txt")))
         Assert.Throws(Of ComponentModel.Win32Exception)(Sub() main.Field_Sticky_cmdLink.PerformClick())
+        main.Field_Sticky_Document.Select(24, 18)
+        Click(main, main.Field_Sticky_cmdWebBook)
+
+        ' every new link, from a sticky or after a delete, has a file of its own
+        Click(main, main.Menu_Main_View_cmdWebBooks)
+        Assert.Equal("Web Book - 2 Links", main.Field_WebBooks.Text)
+        main.List_WebBooks.Text = "www.example.com"
+        Click(main, main.Field_WebBooks_bDelete)
+        Click(main, main.Menu_Main_cmdCreate)
+        Submit(main, "http://example.net")
+        Assert.Equal("Web Book - 2 Links", main.Field_WebBooks.Text)
+        Assert.Equal({"http://example.net", "http://example.org"}, Directory.GetFiles(DataFile("WebBooks")).Select(Function(link) File.ReadAllText(link)).OrderBy(Function(link) link))
     End Sub
 
     <Fact>
