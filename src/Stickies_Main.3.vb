@@ -25,7 +25,9 @@ Partial Public Class Stickies_Main
                 Graphics_OpenGroup = Field_Name
             End If
             Select Case Field_Name
-                Case "Sticky" : Field_Sticky_Document.Focus()
+                ' The toolbar is laid out again: under Mono its first layout can leave the items that
+                ' came back from its overflow stacked over one another.
+                Case "Sticky" : Field_Sticky_Document.Focus() : Menu_Sticky.PerformLayout()
                 Case "Library" : oList_Refresh("Library")
                 Case "Settings" : oList_Refresh("Settings")
                 ' The selected backup is dropped before the list reloads.

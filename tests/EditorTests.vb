@@ -11,6 +11,11 @@ Public Class EditorTests
     Public Sub Job06_FormattingToolbarAndZoomPage()
         Dim main = Editor("make this bold")
         Dim document = main.Field_Sticky_Document
+        ' each toolbar button in its own place on the strip, left to right
+        Dim buttons = main.Menu_Sticky.Items.Cast(Of ToolStripItem)().Where(Function(item) TypeOf item IsNot ToolStripSeparator).ToList()
+        For i = 1 To buttons.Count - 1
+            Assert.True(buttons(i).Placement = ToolStripItemPlacement.Main AndAlso buttons(i).Bounds.Left >= buttons(i - 1).Bounds.Right, buttons(i).Name)
+        Next
         document.Select(0, 4)
         Click(main, main.Field_Sticky_cmdBold)
         Assert.True(document.SelectionFont.Bold, "bold")
