@@ -97,6 +97,8 @@ Module Global_Control
         Try
             My.Computer.FileSystem.WriteAllText(Location, Value, False)
         Catch ex As Exception
+            ' A file that cannot be written is reported to the caller.
+            Throw
         End Try
     End Sub
     ''' <summary>

@@ -16,6 +16,9 @@ Partial Public Class Stickies_Main
         End If
     End Sub
     Private Sub Graphics_SwitchField(ByVal Field_Name As String)
+        ' A slide still running is finished at once, so Current_Group is up to date and the next
+        ' slide starts with both panels at rest.
+        Do While Graphics_OpenGroup <> "" And Graphics_CloseGroup <> "" : Graphics_Open() : Graphics_Close() : Loop
         ' While locked, requests to switch sections are ignored.
         If Flag_Locked = False Then
             ' Picking the section already current skips the slide, but its list and the menus are

@@ -288,7 +288,7 @@ Partial Public Class Stickies_Main
                         Else
                             Try
                                 ' Moves the file into the trash folder. If the move throws, the
-                                ' iteration routine runs instead of alerting.
+                                ' iteration routine runs instead, and only its failure alerts.
                                 Global_Control.oFile_Move(Location_Library & List_Library.Text, Location_Trash & List_Library.Text)
                                 oList_Refresh("Library")
                             Catch ex As Exception
@@ -666,17 +666,21 @@ Partial Public Class Stickies_Main
     End Sub
 
     Private Sub oSticky_OpenLink()
-        If Field_Sticky_Document.SelectedText.Contains("http://") Or Field_Sticky_Document.SelectedText.Contains("Http://") Or Field_Sticky_Document.SelectedText.Contains("www.") Then
+        If Field_Sticky_Document.SelectedText.Contains("http://") Or Field_Sticky_Document.SelectedText.Contains("Http://") Or Field_Sticky_Document.SelectedText.Contains("https://") Or Field_Sticky_Document.SelectedText.Contains("Https://") Or Field_Sticky_Document.SelectedText.Contains("www.") Then
             ' The selected text is started through the shell, which opens a link in the default
-            ' browser.
-            Process.Start(Field_Sticky_Document.SelectedText)
+            ' browser. Text the shell cannot open is warned about.
+            Try
+                Process.Start(Field_Sticky_Document.SelectedText)
+            Catch ex As Exception
+                oAlerts_Taskbar("Warning", "Veldetia Stickies could not open the selected link, please check it and try again")
+            End Try
         Else
             oAlerts_Taskbar("Warning", "You have not selected a web link: Links should have a http or www at the start")
         End If
     End Sub
 
     Private Sub oSticky_AddWebLink()
-        If Field_Sticky_Document.SelectedText.Contains("http://") Or Field_Sticky_Document.SelectedText.Contains("Http://") Or Field_Sticky_Document.SelectedText.Contains("www.") Then
+        If Field_Sticky_Document.SelectedText.Contains("http://") Or Field_Sticky_Document.SelectedText.Contains("Http://") Or Field_Sticky_Document.SelectedText.Contains("https://") Or Field_Sticky_Document.SelectedText.Contains("Https://") Or Field_Sticky_Document.SelectedText.Contains("www.") Then
             My.Computer.FileSystem.WriteAllText(oWebBook_NewFile(), Field_Sticky_Document.SelectedText, True)
             oAlerts_Taskbar("Info", "Selected Link Saved Into Web Books")
         Else

@@ -218,25 +218,31 @@ Partial Public Class Stickies_Main
 
     Private Sub oTrash_Iteration_Internal()
         Try
+            ' A name already in the trash takes the next number. Any other failure goes back to
+            ' oTrash, which warns.
+            If My.Computer.FileSystem.FileExists(Location_Trash & Trash_Iteration & "_" & Current_Sticky) Then Trash_Iteration += 1 : oTrash_Iteration_Internal() : Exit Sub
             My.Computer.FileSystem.CopyFile(Location_Library & Current_Sticky, Location_Trash & Trash_Iteration & "_" & Current_Sticky)
             My.Computer.FileSystem.DeleteFile(Location_Library & Current_Sticky)
             Graphics_SwitchField("Library")
             Trash_Iteration = 1
         Catch ex As Exception
-            Trash_Iteration += 1
-            oTrash_Iteration_Internal()
+            Trash_Iteration = 1
+            Throw
         End Try
     End Sub
 
     Private Sub oTrash_Iteration_External()
         Try
+            ' A name already in the trash takes the next number. Any other failure goes back to
+            ' oTrash, which warns.
+            If My.Computer.FileSystem.FileExists(Location_Trash & Trash_Iteration & "_" & List_Library.Text) Then Trash_Iteration += 1 : oTrash_Iteration_External() : Exit Sub
             My.Computer.FileSystem.CopyFile(Location_Library & List_Library.Text, Location_Trash & Trash_Iteration & "_" & List_Library.Text)
             My.Computer.FileSystem.DeleteFile(Location_Library & List_Library.Text)
             Graphics_SwitchField("Library")
             Trash_Iteration = 1
         Catch ex As Exception
-            Trash_Iteration += 1
-            oTrash_Iteration_External()
+            Trash_Iteration = 1
+            Throw
         End Try
     End Sub
 #End Region

@@ -110,7 +110,11 @@ Partial Public Class Stickies_Main
         If List_WebBooks.Text.Contains(">") Or List_WebBooks.Text = "" Then
             Exit Sub
         Else
-            Process.Start(List_WebBooks.SelectedItem)
+            Try
+                Process.Start(List_WebBooks.SelectedItem)
+            Catch ex As Exception
+                oAlerts_Taskbar("Warning", "Veldetia Stickies could not open the selected link, please check it and try again")
+            End Try
         End If
     End Sub
 
@@ -328,7 +332,7 @@ Partial Public Class Stickies_Main
     End Sub
 
     Private Sub oInput_Edit_WebBook()
-        If Field_Input_tInput.Text.Contains("http://") Or Field_Input_tInput.Text.Contains("HTTP://") Or Field_Input_tInput.Text.Contains("WWW.") Or Field_Input_tInput.Text.Contains("www.") Then
+        If Field_Input_tInput.Text.Contains("http://") Or Field_Input_tInput.Text.Contains("HTTP://") Or Field_Input_tInput.Text.Contains("https://") Or Field_Input_tInput.Text.Contains("HTTPS://") Or Field_Input_tInput.Text.Contains("WWW.") Or Field_Input_tInput.Text.Contains("www.") Then
             oWebBook_Edit()
         Else
             oAlerts_Taskbar("Warning", "Please make sure you enter a valid URL (including http://www.")
@@ -336,7 +340,7 @@ Partial Public Class Stickies_Main
     End Sub
 
     Private Sub oInput_New_WebBook()
-        If Field_Input_tInput.Text.Contains("http://") Or Field_Input_tInput.Text.Contains("HTTP://") Or Field_Input_tInput.Text.Contains("WWW.") Or Field_Input_tInput.Text.Contains("www.") Then
+        If Field_Input_tInput.Text.Contains("http://") Or Field_Input_tInput.Text.Contains("HTTP://") Or Field_Input_tInput.Text.Contains("https://") Or Field_Input_tInput.Text.Contains("HTTPS://") Or Field_Input_tInput.Text.Contains("WWW.") Or Field_Input_tInput.Text.Contains("www.") Then
             oWebBook_Save()
         Else
             oAlerts_Taskbar("Warning", "Please make sure you enter a valid URL (including http://www.")

@@ -43,10 +43,13 @@ Load_Library:
                     List_Library.SelectedIndex = 0
 
                 Catch ex As Exception
+                    ' The list is read once more only when rebuilding the folders brought back a
+                    ' missing one.
+                    Dim Missing As Boolean = Not Directory.Exists(Location_Library)
                     Stickies_Splash.oLoad_Directories()
                     Stickies_Splash.Close()
 
-                    oList_Refresh("Library")
+                    If Missing And Directory.Exists(Location_Library) Then oList_Refresh("Library")
                 End Try
             Case "Trash"
 Load_Trash:
@@ -74,10 +77,13 @@ Load_Trash:
                     List_Trash.SelectedIndex = 0
 
                 Catch ex As Exception
+                    ' The list is read once more only when rebuilding the folders brought back a
+                    ' missing one.
+                    Dim Missing As Boolean = Not Directory.Exists(Location_Trash)
                     Stickies_Splash.oLoad_Directories()
                     Stickies_Splash.Close()
 
-                    oList_Refresh("Trash")
+                    If Missing And Directory.Exists(Location_Trash) Then oList_Refresh("Trash")
                 End Try
             Case "Backups"
 Load_Backups:

@@ -307,6 +307,7 @@ Public Class Stickies_Splash
             ' Any folder that cannot be created ends the program, because the files below need it.
             MsgBox("Veldetia Stickies Cannot Install on Your System, Please Contact Me Online For Further Help (www.notes-support.example)")
             Application.Exit()
+            Exit Sub
         End Try
         Try
             ' A fresh install records "5.0.0", so the next oInitiateLoad pass runs the ">5"
@@ -318,6 +319,7 @@ Public Class Stickies_Splash
         Catch ex As Exception
             MsgBox("Veldetia Stickies Cannot Install on Your System, Please Contact Me Online For Further Help (www.notes-support.example)")
             Application.Exit()
+            Exit Sub
         End Try
         Try
             oLog_Create("C:/Veldetia/Stickies/Settings/AutoSave.txt", "1")
@@ -328,6 +330,7 @@ Public Class Stickies_Splash
         Catch ex As Exception
             MsgBox("Veldetia Stickies Cannot Install on Your System, Please Contact Me Online For Further Help (www.notes-support.example)")
             Application.Exit()
+            Exit Sub
         End Try
 
         Flag_NewUser = True

@@ -24,6 +24,14 @@ Public Class LibraryTests
         main = WithStickies("One", "Two")
         Assert.Equal("Sticky Library - 2 Stickies", main.Field_Library.Text)
         Assert.Equal({"One.rtf", "Two.rtf"}, main.List_Library.Items.Cast(Of String)().OrderBy(Function(n) n))
+
+        ' a library folder that cannot be read leaves the list empty rather than reading it forever
+        Directory.Delete(DataFile("Library"), True)
+        File.WriteAllText(DataFile("Library"), "")
+        Click(main, main.Menu_Main_View_cmdTrash)
+        Click(main, main.Menu_Main_cmdClose)
+        Assert.Equal("Library", Current_Group)
+        Assert.Empty(main.List_Library.Items)
     End Sub
 
     <Fact>
@@ -175,5 +183,12 @@ Public Class LibraryTests
         Assert.Equal("Library", Current_Group)
         Assert.True(File.Exists(DataFile("Trash/1_Junk.rtf")))
         Assert.Empty(Directory.GetFiles(DataFile("Library")))
+
+        ' a sticky whose file has gone is warned about, and nothing lands in the trash
+        main = WithStickies("Gone")
+        File.Delete(DataFile("Library/Gone.rtf"))
+        Click(main, main.Field_Library_bTrash)
+        Assert.Equal("Error Occured, please try again...", Balloon(main))
+        Assert.Empty(Directory.GetFiles(DataFile("Trash")))
     End Sub
 End Class

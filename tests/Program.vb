@@ -120,7 +120,7 @@ Public Module Program
         AddHandler timer.Tick,
             Sub()
                 For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If form IsNot main AndAlso form.Visible AndAlso Not form.GetType().Name.Contains("Balloon") Then
+                    If form IsNot main AndAlso Not TypeOf form Is Stickies_Splash AndAlso form.Visible AndAlso Not form.GetType().Name.Contains("Balloon") Then
                         timer.Dispose()
                         reply(form)
                         Return

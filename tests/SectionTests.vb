@@ -102,21 +102,24 @@ Public Class SectionTests
         Submit(main, "www.example.net")
         Assert.Equal("www.example.net", File.ReadAllText(DataFile("WebBooks/Link 1.txt")))
         Assert.Equal("www.example.net", main.List_WebBooks.Text)
-        ' opening a link is the shell's work, which Mono does not do: the hand-off is made
-        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() main.Field_WebBooks_bOpen.PerformClick())
+        ' opening a link is the shell's work, which Mono does not do: its refusal is warned about
+        Click(main, main.Field_WebBooks_bOpen)
+        Assert.StartsWith("Veldetia Stickies could not open the selected link", Balloon(main))
         Click(main, main.Field_WebBooks_bDelete)
         Assert.Empty(Directory.GetFiles(DataFile("WebBooks")))
         Assert.Equal("> No Links (double click me to add one)", main.List_WebBooks.Text)
 
         Click(main, main.Menu_Main_cmdClose)
         Click(main, main.Menu_Main_cmdCreate)
-        main.Field_Sticky_Document.Text = "see www.example.com and http://example.org"
+        main.Field_Sticky_Document.Text = "see www.example.com and http://example.org or https://example.net"
         Click(main, main.Field_Sticky_cmdWebBook)
         Assert.StartsWith("You have not selected a web link", Balloon(main))
         main.Field_Sticky_Document.Select(4, 15)
         Click(main, main.Field_Sticky_cmdWebBook)
         Assert.Equal("www.example.com", File.ReadAllText(DataFile("WebBooks/Link 1.txt")))
-        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() main.Field_Sticky_cmdLink.PerformClick())
+        main.Field_Sticky_Document.Select(46, 19)
+        Click(main, main.Field_Sticky_cmdLink)
+        Assert.StartsWith("Veldetia Stickies could not open the selected link", Balloon(main))
         main.Field_Sticky_Document.Select(24, 18)
         Click(main, main.Field_Sticky_cmdWebBook)
 
@@ -136,12 +139,12 @@ Public Class SectionTests
         NewFolder()
         Dim main = Launch()
         Click(main, main.Menu_Main_View_cmdWebBooks)
-        For Each link In {"ftp://example.org", "http://a.example", "HTTP://B.EXAMPLE", "www.c.example", "WWW.D.EXAMPLE"}
+        For Each link In {"ftp://example.org", "http://a.example", "HTTP://B.EXAMPLE", "www.c.example", "WWW.D.EXAMPLE", "https://e.example"}
             Click(main, main.Menu_Main_cmdCreate)
             Submit(main, link)
             If Flag_InputStatus Then Click(main, main.Field_Input_bCancel)
         Next
-        Assert.Equal({"HTTP://B.EXAMPLE", "WWW.D.EXAMPLE", "http://a.example", "www.c.example"}, main.List_WebBooks.Items.Cast(Of String)().OrderBy(Function(link) link, StringComparer.Ordinal))
+        Assert.Equal({"HTTP://B.EXAMPLE", "WWW.D.EXAMPLE", "http://a.example", "https://e.example", "www.c.example"}, main.List_WebBooks.Items.Cast(Of String)().OrderBy(Function(link) link, StringComparer.Ordinal))
     End Sub
 
     <Fact>

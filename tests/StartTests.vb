@@ -22,6 +22,18 @@ Public Class StartTests
         Assert.Equal(usage + 1, CInt(File.ReadAllText(DataFile("Control/Usage.txt"))))
         Assert.False(main.Visible)
         Assert.True(Flag_AutoSave)
+
+        ' a data folder that cannot be written is reported once, and the start ends there
+        NewFolder()
+        File.WriteAllText("C:", "")
+        Dim reports = 0
+        Answer(main, Sub(box)
+                         reports += 1
+                         box.Controls.OfType(Of Button)().Single().PerformClick()
+                     End Sub)
+        Launch()
+        Assert.Equal(1, reports)
+        Assert.False(File.Exists(DataFile("Control/Version.txt")))
     End Sub
 
     Public Shared Function RunKey(Optional writable As Boolean = False) As Microsoft.Win32.RegistryKey
@@ -133,6 +145,11 @@ Public Class StartTests
             Assert.Equal(item.Value, Current_Group & " " & commands)
             Assert.Equal(0, main.Field.Controls("Field_" & Current_Group).Left)
         Next
+        ' a section picked while a slide is still running: every panel still comes to rest
+        main.Menu_Main_View_cmdTrash.PerformClick()
+        Run(main, "Graphics_Tick", Nothing, EventArgs.Empty)
+        Click(main, main.Menu_Main_View_cmdSettings)
+        Assert.Equal({"Field_Settings"}, main.Field.Controls.Cast(Of Control)().Where(Function(panel) panel IsNot main.Field_Input AndAlso panel.Left <> 320).Select(Function(panel) panel.Name))
         Click(main, main.Menu_Main_cmdClose)
         Assert.Equal("Library", Current_Group)
         Click(main, main.Menu_Main_cmdClose)
