@@ -147,5 +147,6 @@ Module Global_Control
         ' the same name is overwritten.
         Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         key.SetValue(name, path)
+        key.Close()
     End Sub
 End Module

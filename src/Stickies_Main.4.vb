@@ -326,15 +326,14 @@ Partial Public Class Stickies_Main
                     If .ShowDialog() = DialogResult.OK Then
                         Dim path As String = .SelectedPath
                         ' Windows accepts "/" as a separator here. CopyFile does not overwrite, so
-                        ' an existing file of the same name throws, and that is swallowed with no
-                        ' alert.
+                        ' an existing file of the same name throws, and the alert below tells of it.
                         My.Computer.FileSystem.CopyFile(Location_Library & List_Library.Text, path & "/" & List_Library.Text)
                         oAlerts_Taskbar("Info", "Sticky Exported Successfully")
                     End If
                 End With
             End If
         Catch ex As Exception
-
+            oAlerts_Taskbar("Warning", "Unfortunately the Export Operation has not worked, please try again!")
         End Try
     End Sub
 
@@ -424,6 +423,7 @@ Partial Public Class Stickies_Main
             If Field_Sticky_Document.SelectionFont.Bold Then
                 newFontStyle = Drawing.FontStyle.Regular
             End If
+            Field_Sticky_Document.SelectionFont = New Font(currentFont, newFontStyle)
         End If
         'Change Interface To Sticky Clear
         oSticky_ZoomReset()

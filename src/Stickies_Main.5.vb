@@ -52,7 +52,7 @@ Partial Public Class Stickies_Main
                         My.Computer.FileSystem.CopyDirectory(Location_Backups & List_Backups_Folders.Text, LocationTarget & "/" & List_Backups_Folders.Text & "/")
                         oAlerts_Taskbar("Info", "Backup Exported Successfully")
                     Else
-                        If DialogResult <> "" Then oAlerts_Taskbar("Warning", "You did not select a valid location")
+                        oAlerts_Taskbar("Warning", "You did not select a valid location")
                     End If
                 End With
             End If
@@ -78,6 +78,7 @@ Partial Public Class Stickies_Main
                 oAlerts_Taskbar("Warning", "A Backup was not created because there are no Stickies in your Library")
             End If
         Catch ex As Exception
+            oAlerts_Taskbar("Warning", "Veldetia Stickies could not create the backup, please try again")
         End Try
     End Sub
 
@@ -405,12 +406,14 @@ Partial Public Class Stickies_Main
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         key.SetValue(name, path)
+        key.Close()
     End Sub
 
     Private Sub oSettings_StartupOff(ByVal name As String)
         Dim key As Microsoft.Win32.RegistryKey
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         key.DeleteValue(name, False)
+        key.Close()
     End Sub
 
 #End Region

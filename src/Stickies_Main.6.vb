@@ -169,7 +169,8 @@ Partial Public Class Stickies_Main
                 My.Computer.FileSystem.DeleteFile("C:/Veldetia/Stickies/" & Current_WebBook)
                 oList_Refresh("WebBooks")
             Catch ex As Exception
-
+                oAlerts_Taskbar("Warning", "Veldetia Stickies could not remove the selected link, please try again")
+                oList_Refresh("WebBooks")
             End Try
         End If
     End Sub

@@ -107,7 +107,7 @@ Load_Backups:
                             List_Backups_Folders.Items.Add(Folder_Backup.Name)
                         Next
 
-                        List_Backups_Files.Text = "Current Backup: None"
+                        Field_Backups_pFiles.Text = "Current Backup: None"
 
                         Count_Backups = List_Backups_Folders.Items.Count
 

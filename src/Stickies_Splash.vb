@@ -270,8 +270,10 @@ Public Class Stickies_Splash
                 Try
                     oDirectory_Create("C:/Veldetia/Stickies/WebBooks/")
                 Catch ex As Exception
-                    ' Failing to create WebBooks falls back to a full reinstall.
+                    ' Failing to create WebBooks falls back to a full reinstall, which loads again
+                    ' itself.
                     oInstall_Everything()
+                    Exit Sub
                 End Try
             Case ">5"
                 oDirectory_Create("C:/Veldetia/Stickies/Board/")
