@@ -29,7 +29,7 @@ Public Class StartTests
         Dim reports = 0
         Answer(main, Sub(box)
                          reports += 1
-                         box.Controls.OfType(Of Button)().Single().PerformClick()
+                         Press(box, "OK")
                      End Sub)
         Launch()
         Assert.Equal(1, reports)
