@@ -1,4 +1,0 @@
-Partial Class Stickies_Main
-    Inherits System.Windows.Forms.Form
-
-End Class
