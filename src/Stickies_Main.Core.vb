@@ -381,8 +381,6 @@ Partial Public Class Stickies_Main
                 Case Else
                     Graphics_SwitchField("Sticky")
                     Dialog_Open.FileName = Location_Library & List_Library.Text
-                    Dim cutfile As String = IO.Path.GetExtension(Dialog_Open.FileName)
-                    cutfile = cutfile.ToUpper
                     ' Loaded as RichText, so a file that is not RTF throws and the catch just
                     ' refreshes the library.
                     Field_Sticky_Document.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
@@ -439,8 +437,6 @@ Partial Public Class Stickies_Main
                     Click_SaveAs()
                 Case Else
                     If Field_Sticky_Document.Modified Then
-                        Dim cutfile As String = IO.Path.GetExtension(Global_Control.Location_Library & Current_Sticky)
-                        cutfile = cutfile.ToUpper
                         ' SaveFile with only a path writes RTF.
                         Field_Sticky_Document.SaveFile(Location_Library & Current_Sticky)
 
@@ -460,8 +456,6 @@ Partial Public Class Stickies_Main
             Dialog_Save.FileName = Location_Library & Field_Input_tInput.Text & ".rtf"
             'Set Filetype
             Dim SaveFile As String = Field_Input_tInput.Text & ".rtf"
-            Dim cutfile As String = IO.Path.GetExtension(Dialog_Save.FileName)
-            cutfile = cutfile.ToUpper
             'Save File
             Field_Sticky_Document.SaveFile(Dialog_Save.FileName, RichTextBoxStreamType.RichText)
 

@@ -33,20 +33,19 @@ Partial Public Class Stickies_Main
         If Flag_InputStatus = False Then Current_Board = "1"
     End Sub
     Private Sub Field_Board_txt2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Field_Board_txt2.MouseDown
-        ' CStr(2) yields "2", the same value the image handlers assign as a literal.
-        If Flag_InputStatus = False Then Current_Board = CStr(2)
+        If Flag_InputStatus = False Then Current_Board = "2"
     End Sub
     Private Sub Field_Board_txt3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Field_Board_txt3.MouseDown
-        If Flag_InputStatus = False Then Current_Board = CStr(3)
+        If Flag_InputStatus = False Then Current_Board = "3"
     End Sub
     Private Sub Field_Board_txt4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Field_Board_txt4.MouseDown
-        If Flag_InputStatus = False Then Current_Board = CStr(4)
+        If Flag_InputStatus = False Then Current_Board = "4"
     End Sub
     Private Sub Field_Board_txt5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Field_Board_txt5.MouseDown
-        If Flag_InputStatus = False Then Current_Board = CStr(5)
+        If Flag_InputStatus = False Then Current_Board = "5"
     End Sub
     Private Sub Field_Board_txt6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Field_Board_txt6.MouseDown
-        If Flag_InputStatus = False Then Current_Board = CStr(6)
+        If Flag_InputStatus = False Then Current_Board = "6"
     End Sub
     Private Sub Field_Board_cmdRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Field_Board_cmdRemove.Click
         oBoard_Remove()

@@ -214,9 +214,8 @@ Partial Public Class Stickies_Main
     ''' focus goes to the input on the visible page.
     ''' </summary>
     Private Sub Graphics_MoveInputBox()
-        Dim DisplayType As Boolean = True
         Select Case Flag_InputStatus
-            Case DisplayType
+            Case True
                 If Field_Input.Location.Y <> 298 Then Field_Input.Location = New Point(Field_Input.Location.X, Field_Input.Location.Y - 5) Else Flag_InputStatus = True : Flag_InputMove = False : If Field_Input_pText.Visible = True Then Field_Input_tInput.Focus() : Field_Input_tInput.SelectAll() Else If Field_Input_pCalendar.Visible = True Then Field_Input_tCalendar.Focus() Else If Field_Input_pZoom.Visible = True Then Field_Input_bZoomIn.Focus()
             Case Else
                 If Field_Input.Location.Y <> 368 Then Field_Input.Location = New Point(Field_Input.Location.X, Field_Input.Location.Y + 5) Else Flag_InputStatus = False : Flag_InputMove = False

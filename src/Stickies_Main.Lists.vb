@@ -166,8 +166,8 @@ Load_WebBooks:
                         ' list entry and the stored link.
                         oLog_Load("WebBooks/" & File_Info.Name)
                         List_WebBooks.Items.Add(Log_Data)
-                        WebLink(CInt(File_Page)) = Log_Data
-                        WebFile(CInt(File_Page)) = "WebBooks/" & File_Info.Name
+                        WebLink(File_Page) = Log_Data
+                        WebFile(File_Page) = "WebBooks/" & File_Info.Name
 
                         File_Page = File_Page + 1
                     Next
@@ -291,7 +291,7 @@ Load_Board:
                 Dim oCount As Single = List_Library.Items.Count
 
                 Do While oCount > 0
-                    List_Library.SelectedIndex = CInt(oCount - 1)
+                    List_Library.SelectedIndex = oCount - 1
 
                     Field_Input_Board_txtSticky.Items.Add(List_Library.Text)
                     oCount -= 1
@@ -312,8 +312,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
 
                                     ' With RichTextBoxStreamType.RichText, LoadFile throws when
                                     ' the file is missing or is not valid RTF. Either failure
@@ -333,9 +331,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
-
                                     Field_Board_txt2.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
                                 Catch ex As Exception
                                     oLog_Replace("C:/Veldetia/Stickies/Board/2.txt", "")
@@ -350,9 +345,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
-
                                     Field_Board_txt3.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
                                 Catch ex As Exception
                                     oLog_Replace("C:/Veldetia/Stickies/Board/3.txt", "")
@@ -367,9 +359,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
-
                                     Field_Board_txt4.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
                                 Catch ex As Exception
                                     oLog_Replace("C:/Veldetia/Stickies/Board/4.txt", "")
@@ -384,9 +373,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
-
                                     Field_Board_txt5.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
                                 Catch ex As Exception
                                     oLog_Replace("C:/Veldetia/Stickies/Board/5.txt", "")
@@ -401,9 +387,6 @@ Load_Board:
                             Else
                                 Try
                                     Dialog_Open.FileName = Log_Data
-                                    Dim Ext As String = Path.GetExtension(Dialog_Open.FileName)
-                                    Ext = Ext.ToUpper
-
                                     Field_Board_txt6.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
                                 Catch ex As Exception
                                     oLog_Replace("C:/Veldetia/Stickies/Board/6.txt", "")

@@ -166,8 +166,6 @@ Partial Public Class Stickies_Main
             oAlerts_Taskbar("Warning", "Please select an item and try again")
         Else
             Dialog_Open.FileName = Location_Trash & List_Trash.Text
-            Dim Format As String = IO.Path.GetExtension(Dialog_Open.FileName)
-            Format = Format.ToUpper
             Field_Sticky_Document.LoadFile(Dialog_Open.FileName, RichTextBoxStreamType.RichText)
             oAlerts_Taskbar("Information", Field_Sticky_Document.Text)
         End If
@@ -296,7 +294,6 @@ Partial Public Class Stickies_Main
                 If Item.ToString.Contains(".txt") Then
                     Dim Objectstring As String
                     Dim Objectstring2 As String
-                    Dim Format As String
                     Try
                         Temp = Item
                         Dim objreader As New System.IO.StreamReader(Temp)
@@ -308,8 +305,6 @@ Partial Public Class Stickies_Main
                             oAlerts_Taskbar("Warning", "You did not type a valid name, Only use numbers and letters, and do not use a name that is already in your Library!")
                         Else
                             Objectstring2 = Location_Library & Name & ".rtf"
-                            Format = IO.Path.GetExtension(Objectstring2)
-                            Format = Format.ToUpper
                             Field_Sticky_Document.SaveFile(Objectstring2, RichTextBoxStreamType.RichText)
                             List_Import_Done.Items.Add(Item)
                         End If

@@ -199,7 +199,6 @@ Public Class Stickies_Splash
     End Sub
     Public Sub oLoad_Complete()
         'vloads Stickies_Main
-        Dim flag As Boolean = True
         Select Case Flag_NewUser
             Case False
                 'vloads Stickies_Main form to the left and depends on the topmost settings.
@@ -213,8 +212,7 @@ Public Class Stickies_Splash
                 Stickies_Main.Show()
                 Stickies_Main.Hide()
                 Me.Close()
-            ' flag is always True, so this case catches a new user.
-            Case flag
+            Case True
                 Stickies_Main.ShowInTaskbar = True
                 Stickies_Main.WindowState = FormWindowState.Normal
                 Stickies_Main.Show()
