@@ -110,8 +110,8 @@ Partial Public Class Stickies_Main
         End If
     End Sub
     Private Sub Field_Security_tInput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Field_Security_tInput.KeyPress
-        ' ChrW(13) is the carriage return sent by the Enter key.
-        If e.KeyChar = ChrW(13) Then
+        ' The Enter key sends a carriage return.
+        If e.KeyChar = ControlChars.Cr Then
 
             ' Enter unlocks only on a match. A wrong password here gives no warning and keeps the
             ' typed text, unlike the submit button.
@@ -183,7 +183,7 @@ Partial Public Class Stickies_Main
     End Sub
     Private Sub Field_Input_tInput_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Field_Input_tInput.KeyPress
         ' Enter submits the input box the same way the select button does.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             oInput_Submit()
         End If
     End Sub

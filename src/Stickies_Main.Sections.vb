@@ -421,42 +421,42 @@ Partial Public Class Stickies_Main
             Select Case Current_Board
                 Case 1
                     oLog_Load("Board/1.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
                     End If
                 Case 2
                     oLog_Load("Board/2.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
                     End If
                 Case 3
                     oLog_Load("Board/3.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
                     End If
                 Case 4
                     oLog_Load("Board/4.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
                     End If
                 Case 5
                     oLog_Load("Board/5.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
                     End If
                 Case 6
                     oLog_Load("Board/6.txt")
-                    Log_Data = Log_Data.Substring(29)
+                    Log_Data = Log_Data.Substring(Location_Library.Length)
                     If List_Library.Items.Contains(Log_Data) Then
                         List_Library.Text = Log_Data
                         oSticky_Open()
