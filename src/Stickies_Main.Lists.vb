@@ -14,7 +14,6 @@ Partial Public Class Stickies_Main
     Private Sub oList_Refresh(ByVal WhichList As String)
         Select Case WhichList
             Case "Library"
-Load_Library:
                 Try
                     List_Library.Items.Clear()
 
@@ -52,7 +51,6 @@ Load_Library:
                     If Missing And Directory.Exists(Location_Library) Then oList_Refresh("Library")
                 End Try
             Case "Trash"
-Load_Trash:
                 Try
                     List_Trash.Items.Clear()
 
@@ -86,7 +84,6 @@ Load_Trash:
                     If Missing And Directory.Exists(Location_Trash) Then oList_Refresh("Trash")
                 End Try
             Case "Backups"
-Load_Backups:
                 ' Runs on every refresh of this panel, before the folder or file list is read.
                 ' This case has no Try, so a failure in either directory read goes straight to the
                 ' caller.
@@ -150,7 +147,6 @@ Load_Backups:
                         Field_Backups_pInformation.SendToBack()
                 End Select
             Case "WebBooks"
-Load_WebBooks:
                 Try
                     List_WebBooks.Items.Clear()
                     ' WebLink and WebFile are filled from slot 1 upward, and slot 0 is never
@@ -193,7 +189,6 @@ Load_WebBooks:
                     oList_Refresh("WebBooks")
                 End Try
             Case "Import"
-Load_Import:
                 ' The import queue is not read from disk. It counts the list's own items, so the
                 ' placeholder is removed first to keep it out of the count.
                 If List_Import.Items.Contains("> Queue Empty (double click me to add an item)") Then List_Import.Items.Remove("> Queue Empty (double click me to add an item)")
@@ -220,7 +215,6 @@ Load_Import:
                 ' Index 0 exists here because an empty queue got the placeholder.
                 List_Import.SelectedIndex = 0
             Case "Settings"
-Load_Settings:
                 ' The password box is cleared first. When no password is stored, it stays empty.
                 Field_Settings_tPassword.Text = ""
                 Field_Settings_pSettings.SelectTab(0)
@@ -265,9 +259,8 @@ Load_Settings:
                     Field_Settings_tPassword.Text = Security_Password
                 End If
             Case "Board"
-' Every slot is first reset to empty text with its placeholder image hidden. The loop below then
-' shows either the note or the image for each of the six slots.
-Load_Board:
+                ' Every slot is first reset to empty text with its placeholder image hidden. The loop
+                ' below then shows either the note or the image for each of the six slots.
                 Field_Board_txt1.Text = ""
                 Field_Board_txt2.Text = ""
                 Field_Board_txt3.Text = ""
