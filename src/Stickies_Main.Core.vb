@@ -689,8 +689,8 @@ Partial Public Class Stickies_Main
 
     Private Sub oSticky_WordCount()
         ' Splits on spaces and line breaks, leaving out empty pieces, so an empty note reports 0.
-        Dim strArray() As String = Field_Sticky_Document.Text.Split(New Char() {" "c, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        oAlerts_Taskbar("Info", UBound(strArray) + 1 & " Words in this Sticky")
+        Dim Words() As String = Field_Sticky_Document.Text.Split(New Char() {" "c, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        oAlerts_Taskbar("Info", UBound(Words) + 1 & " Words in this Sticky")
         Field_Sticky_Document.Focus()
     End Sub
 

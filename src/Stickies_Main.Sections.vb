@@ -292,20 +292,20 @@ Partial Public Class Stickies_Main
                 Catch ex As Exception
                 End Try
                 If Item.ToString.Contains(".txt") Then
-                    Dim Objectstring As String
-                    Dim Objectstring2 As String
+                    Dim FileText As String
+                    Dim StickyPath As String
                     Try
                         Temp = Item
                         Dim objreader As New System.IO.StreamReader(Temp)
-                        Objectstring = objreader.ReadToEnd()
+                        FileText = objreader.ReadToEnd()
                         objreader.Close()
-                        Field_Sticky_Document.Text = Objectstring
+                        Field_Sticky_Document.Text = FileText
                         Dim Name = InputBox("Please Enter a Name For: " & Item, "Veldetia Stickies Import", "None", Location.X - 10, Location.Y - 170)
                         If Name = "" Or List_Library.Items.Contains(Name & ".rtf") Then
                             oAlerts_Taskbar("Warning", "You did not type a valid name, Only use numbers and letters, and do not use a name that is already in your Library!")
                         Else
-                            Objectstring2 = Location_Library & Name & ".rtf"
-                            Field_Sticky_Document.SaveFile(Objectstring2, RichTextBoxStreamType.RichText)
+                            StickyPath = Location_Library & Name & ".rtf"
+                            Field_Sticky_Document.SaveFile(StickyPath, RichTextBoxStreamType.RichText)
                             List_Import_Done.Items.Add(Item)
                         End If
                     Catch ex As Exception
